@@ -368,7 +368,7 @@ Public Class RamChlorInput
         s = projOrg.actFlderPath + "\" + projOrg.actName + ".BAT"
         ' This blocks the UI thread until the batch exits. The completion message shows whatever
         ' the exit code was.
-        Process.Start(s).WaitForExit()
+        Process.Start("cmd", "/c """ & s & """").WaitForExit()
         MsgBox("REMChlor Model Simulation has completed", MsgBoxStyle.OkOnly, "REMChlor Model")
     End Sub
     ''' <summary>
