@@ -123,8 +123,8 @@ Public Module Helpers
     ''' </summary>
     Public Function RunCopy(ByVal main As MIDImainAPP, ByVal shipped As String) As String
         Dim file As String = CopyProject(shipped, "Run")
-        main.openProjectFile(file)
-        Using answers As New DialogAnswers()
+        Using answers As New DialogAnswers(DialogResult.No, DialogResult.OK)
+            main.openProjectFile(file)
             main.MenuItem23.PerformClick()
         End Using
         Return Path.GetDirectoryName(file)

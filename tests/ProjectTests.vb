@@ -43,7 +43,7 @@ Public Class ProjectTests
 
     <Fact> Public Sub ParameterChecksResetOrClampWhatIsTyped()
         Dim main As MIDImainAPP = StartMain()
-        DoubleClickNode(main, main.MainTREE, "Sample")
+        main.openProjectFile(CopyProject("Sample", "Checked"))
         Dim form As RamChlorInput = main.InputForm
         Dim rate As DataRow = form.XmlSchemaRamChlorINIT1.Tables("RateConst").Select("Component = 'C3' AND Zone = 2 AND TimePeriod = 1")(0)
         form.TB321.Text = "0.7"
