@@ -379,6 +379,18 @@ Namespace SoftwareFX.ChartFX
         End Function
 
         ''' <summary>
+        ''' The text of the DataSource's label column at a point, or the X value.
+        ''' </summary>
+        Private Function PointLabel(ByVal pointIndex As Integer, ByVal x As Double) As String
+            If Not source Is Nothing Then
+                For i As Integer = 0 To source.Columns.Count - 1
+                    If DataType(i) = Global.SoftwareFX.ChartFX.DataType.Label Then Return CStr(source.Rows(pointIndex).Item(i))
+                Next
+            End If
+            Return x.ToString("G4")
+        End Function
+
+        ''' <summary>
         ''' Plots Y on a log scale when AxisY.LogBase is set and every value is positive.
         ''' </summary>
         Private Function PlotY(ByVal v As Double, ByVal useLog As Boolean) As Double
@@ -396,7 +408,7 @@ Namespace SoftwareFX.ChartFX
                     top += t.Font.GetHeight(g) + 2
                 End If
             Next
-            Dim area As New RectangleF(LeftGap + 50, top + 10, Width - LeftGap - RightGap - 70, Height - top - BottomGap - 50)
+            Dim area As New RectangleF(LeftGap + 50, top + 30, Width - LeftGap - RightGap - 70, Height - top - BottomGap - 70)
             If area.Width < 10 Or area.Height < 10 Then Exit Sub
             g.DrawRectangle(Pens.Gray, area.X, area.Y, area.Width, area.Height)
             g.DrawString(AxisX.Title.Text, AxisX.Title.Font, Brushes.Black, area.X, area.Bottom + 20)
@@ -418,8 +430,8 @@ Namespace SoftwareFX.ChartFX
             If xMax = xMin Then xMax = xMin + 1
             g.DrawString(yMax.ToString("G4") & If(useLog, " (log)", ""), Font, Brushes.Black, LeftGap, area.Y)
             g.DrawString(yMin.ToString("G4"), Font, Brushes.Black, LeftGap, area.Bottom - Font.Height)
-            g.DrawString(xMin.ToString("G4"), Font, Brushes.Black, area.X, area.Bottom + 2)
-            g.DrawString(xMax.ToString("G4"), Font, Brushes.Black, area.Right - 40, area.Bottom + 2)
+            g.DrawString(PointLabel(0, xMin), Font, Brushes.Black, area.X, area.Bottom + 2)
+            g.DrawString(PointLabel(NValues - 1, xMax), Font, Brushes.Black, area.Right - 40, area.Bottom + 2)
 
             Dim palette() As Color = {Color.Blue, Color.Red, Color.Green, Color.Orange, Color.Purple, Color.Brown, Color.Teal, Color.Magenta}
             Dim plotted(NSeries - 1, NValues - 1) As PointF
