@@ -53,10 +53,17 @@ Public Module Helpers
     End Sub
 
     ''' <summary>
+    ''' Puts the register back as it ships: one INIT row.
+    ''' </summary>
+    Public Sub ShipRegister()
+        File.WriteAllText(Register, "<ProjectDir><Project><Type>INIT</Type><Name>INIT</Name><Path>INIT</Path></Project></ProjectDir>")
+    End Sub
+
+    ''' <summary>
     ''' Puts the register back as it ships, then lets ProjectOrg seed it as the first start does.
     ''' </summary>
     Public Sub SeedRegister()
-        File.WriteAllText(Register, "<ProjectDir><Project><Type>INIT</Type><Name>INIT</Name><Path>INIT</Path></Project></ProjectDir>")
+        ShipRegister()
         Using answers As New DialogAnswers()
             Dim org As New ProjectOrg(New TreeView, New DataSet)
         End Using

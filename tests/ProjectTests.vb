@@ -4,7 +4,7 @@
 Public Class ProjectTests
 
     <Fact> Public Sub FirstStartSeedsTheRegisterAndTheNextStartListsIt()
-        File.WriteAllText(Register, "<ProjectDir><Project><Type>INIT</Type><Name>INIT</Name><Path>INIT</Path></Project></ProjectDir>")
+        ShipRegister()
         Using answers As New DialogAnswers()
             Dim org As New ProjectOrg(New TreeView, New DataSet)
             Assert.Contains("Initialization Complete", answers.AllSeen)

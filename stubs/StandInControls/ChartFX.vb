@@ -60,29 +60,41 @@ Namespace SoftwareFX.ChartFX
     End Enum
 
     ''' <summary>
+    ''' A part of a chart: a title, a series or an axis.
+    ''' </summary>
+    Public Class ChartItem
+        Friend Owner As Control
+
+        ''' <summary>
+        ''' Repaints the chart after a change that shows.
+        ''' </summary>
+        Protected Sub Changed()
+            If Not Owner Is Nothing Then Owner.Invalidate()
+        End Sub
+    End Class
+
+    ''' <summary>
     ''' A list whose indexer adds default items up to the index asked for, as a chart holds a
     ''' title, series or axis for any index it is given.
     ''' </summary>
-    Public Class ItemList(Of T As New)
+    Public Class ItemList(Of T As {ChartItem, New})
         Inherits List(Of T)
+        Friend Owner As Control
 
-        Default Public Shadows Property Item(ByVal index As Integer) As T
+        Default Public Shadows ReadOnly Property Item(ByVal index As Integer) As T
             Get
                 While Count <= index
-                    Add(New T)
+                    Dim added As New T
+                    added.Owner = Owner
+                    Add(added)
                 End While
                 Return MyBase.Item(index)
             End Get
-            Set(ByVal value As T)
-                While Count <= index
-                    Add(New T)
-                End While
-                MyBase.Item(index) = value
-            End Set
         End Property
     End Class
 
     Public Class TitleDockable
+        Inherits ChartItem
         Public Property Text As String = ""
         Public Property Font As Font = New Font("Arial", 10)
         Public Property DrawingArea As Boolean
@@ -102,6 +114,7 @@ Namespace SoftwareFX.ChartFX
     End Class
 
     Public Class Axis
+        Inherits ChartItem
         Public Property Title As New AxisTitle
         Public Property LabelsFormat As New ValueFormat
         Public Property Font As Font
@@ -118,7 +131,19 @@ Namespace SoftwareFX.ChartFX
     End Class
 
     Public Class SeriesAttributes
-        Public Property Visible As Boolean = True
+        Inherits ChartItem
+        Private shown As Boolean = True
+
+        Public Property Visible() As Boolean
+            Get
+                Return shown
+            End Get
+            Set(ByVal value As Boolean)
+                shown = value
+                Changed()
+            End Set
+        End Property
+
         Public Property Color As Color
         Public Property AlternateColor As Color
         Public Property Border As Boolean
@@ -169,6 +194,7 @@ Namespace SoftwareFX.ChartFX
         Public Sub New()
             DoubleBuffered = True
             BackColor = Color.White
+            Series.Owner = Me
         End Sub
 
         Public Property Titles As New ItemList(Of TitleDockable)
