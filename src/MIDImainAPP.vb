@@ -19,7 +19,7 @@ Public Class MIDImainAPP
 
     End Sub
 
-    Private Sub MIDImainAPP_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MIDImainAPP_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         porg = New ProjectOrg(MainTREE, New DataSet)
         MainTREE.ExpandAll()
     End Sub

@@ -5,11 +5,14 @@ Public Class ProjectTests
 
     <Fact> Public Sub FirstStartSeedsTheRegisterAndTheNextStartListsIt()
         ShipRegister()
+        Dim first As New MIDImainAPP
         Using answers As New DialogAnswers()
-            Dim org As New ProjectOrg(New TreeView, New DataSet)
+            first.Show()
+            Application.DoEvents()
             Assert.Contains("Initialization Complete", answers.AllSeen)
         End Using
         EndExit()
+        Assert.True(first.IsDisposed Or Not first.Visible)
         Dim main As New MIDImainAPP
         main.Show()
         Dim names As New List(Of String)
