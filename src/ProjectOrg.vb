@@ -54,13 +54,14 @@ Public Class ProjectOrg
         Dim fl As String = Application.StartupPath & "\SystemFiles\ProjectDir.pds"
         Dim temp As System.IO.Stream
         Try
-            ' If the file cannot be opened, ds1 is left untouched and the error is swallowed.
+            ' If the file cannot be opened, ds1 is left untouched and the error is shown.
             temp = New FileStream(fl, FileMode.Open)
             ds1.Clear()
             ds1.ReadXml(temp)
             temp.Close()
         Catch ex As Exception
             If temp IsNot Nothing Then temp.Close()
+            MsgBox(ex.Message)
         End Try
         ' Both roots are added even when the read fails; loadTree and addProject always add under
         ' Nodes(0).
@@ -166,13 +167,15 @@ Public Class ProjectOrg
         Dim fl As String = Application.StartupPath & "\SystemFiles\ProjectDir.pds"
         Dim temp As FileStream
         Try
-            ' Create truncates the register first, so a failure during WriteXml leaves a partial
-            ' file, and the error is swallowed.
-            temp = New FileStream(fl, FileMode.Create)
+            ' The register is written beside the old one and then put in its place, so a failure
+            ' during WriteXml leaves the old register whole, and the error is shown.
+            temp = New FileStream(fl & ".new", FileMode.Create)
             ds1.WriteXml(temp)
             temp.Close()
+            File.Replace(fl & ".new", fl, Nothing)
         Catch ex As Exception
             If temp IsNot Nothing Then temp.Close()
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region

@@ -133,8 +133,8 @@ Public Class RamChlorInput
         Next
     End Sub
     ''' <summary>
-    ''' Clear runs only after the file opens. If the open fails, d keeps its earlier contents. Read
-    ''' errors are swallowed with no message, so a missing file leaves the form showing whatever d
+    ''' Clear runs only after the file opens. If the open fails, d keeps its earlier contents. A read
+    ''' error is shown in a message, so a missing file is reported before the form shows whatever d
     ''' already held.
     ''' </summary>
     Public Sub readXMLdata(ByVal filename As String, ByVal d As DataSet)
@@ -146,6 +146,7 @@ Public Class RamChlorInput
             ObjStreamReader.Close()
         Catch ex As Exception
             If Not ObjStreamReader Is Nothing Then ObjStreamReader.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -161,7 +162,7 @@ Public Class RamChlorInput
         Dim dum(0) As Object
         Dim OutputArray(8) As Object
         str = projOrg.actFlderPath & "risk.out"
-        Dim fs As New FileStream(str, FileMode.Open, FileAccess.ReadWrite)
+        Dim fs As New FileStream(str, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
         Dim objStreamReader As New StreamReader(fs)
         Dim line As String = objStreamReader.ReadLine()
         i = 0
@@ -178,14 +179,16 @@ Public Class RamChlorInput
                     line = objStreamReader.ReadLine()
                     ' The time is read from characters 10 to 29 of the line after "variables". A
                     ' shorter line throws here.
-                    dum(0) = CDbl(line.Substring(9, 20))
+                    dum(0) = Double.Parse(line.Substring(9, 20), Globalization.CultureInfo.InvariantCulture)
                     XmlSchemaRamChlorOutput11.Tables("OutTime").Rows.Add(dum)
                 Else
                     Try
                         txtParts = Split(line, " ")
                         j = 1
                         ' newArray has nine slots: the block time and up to eight values. A ninth
-                        ' value throws and is reported by the inner Catch.
+                        ' value throws and is reported by the inner Catch. It starts empty for each
+                        ' line, so a shorter line leaves no values of the line before.
+                        ReDim newArray(8)
                         newArray(0) = dum(0)
                         For Each tmp In txtParts
                             If Trim(tmp).Length > 0 Then
@@ -479,7 +482,9 @@ Public Class RamChlorInput
 
         Else
             ' Clearing the box writes "0". That raises TextChanged again and stores 0 as the rate.
+            ' The "0" is selected, so the next digit typed replaces it.
             TB.Text = 0
+            TB.SelectAll()
         End If
     End Sub
 
@@ -668,54 +673,56 @@ Public Class RamChlorInput
     End Sub
 
     Private Sub TextBox57_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox57.Leave
-        ' The range is 0 to 1 inclusive. Focus goes back to the box until the value is fixed.
-        If CDbl(TextBox57.Text) > 1 Or CDbl(TextBox57.Text) < 0 Then
+        ' The range is 0 to 1 inclusive, and text that is not a number is out of range. Focus goes
+        ' back to the box until the value is fixed.
+        If Not IsNumeric(TextBox57.Text) OrElse CDbl(TextBox57.Text) > 1 OrElse CDbl(TextBox57.Text) < 0 Then
             MsgBox("Fraction Removed must be between 0 and 1", MsgBoxStyle.OkOnly, "Input Error")
             TextBox57.Select()
         End If
     End Sub
 
     Private Sub TextBox2_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox2.Leave
-        ' Values below 1 are raised to 1.
-        If CDbl(TextBox2.Text) < 1 Then
+        ' Values below 1 are raised to 1; an empty box or text that is not a number becomes 1 too.
+        If Not IsNumeric(TextBox2.Text) OrElse CDbl(TextBox2.Text) < 1 Then
             TextBox2.Text = 1
         End If
     End Sub
 
     Private Sub TextBox7_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox7.Leave
-        If CDbl(TextBox7.Text) < 1 Then
+        If Not IsNumeric(TextBox7.Text) OrElse CDbl(TextBox7.Text) < 1 Then
             TextBox7.Text = 1
         End If
     End Sub
 
     Private Sub TextBox10_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox10.Leave
-        If CDbl(TextBox10.Text) < 1 Then
+        If Not IsNumeric(TextBox10.Text) OrElse CDbl(TextBox10.Text) < 1 Then
             TextBox10.Text = 1
         End If
     End Sub
 
     Private Sub TextBox13_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox13.Leave
-        If CDbl(TextBox13.Text) < 1 Then
+        If Not IsNumeric(TextBox13.Text) OrElse CDbl(TextBox13.Text) < 1 Then
             TextBox13.Text = 1
         End If
     End Sub
 
     Private Sub TextBox3_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.Leave
-        ' Zero or negative values are replaced by 0.1, so the value stays strictly positive.
-        If CDbl(TextBox3.Text) <= 0 Then
+        ' Zero or negative values, and text that is not a number, are replaced by 0.1, so the value
+        ' stays strictly positive.
+        If Not IsNumeric(TextBox3.Text) OrElse CDbl(TextBox3.Text) <= 0 Then
             TextBox3.Text = 0.1
         End If
     End Sub
 
     Private Sub TextBox9_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox9.Leave
-        ' Negative values are clamped to 0; zero itself is allowed.
-        If CDbl(TextBox9.Text) < 0 Then
+        ' Negative values, and text that is not a number, are clamped to 0; zero itself is allowed.
+        If Not IsNumeric(TextBox9.Text) OrElse CDbl(TextBox9.Text) < 0 Then
             TextBox9.Text = 0
         End If
     End Sub
 
     Private Sub TextBox12_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox12.Leave
-        If CDbl(TextBox12.Text) < 0 Then
+        If Not IsNumeric(TextBox12.Text) OrElse CDbl(TextBox12.Text) < 0 Then
             TextBox12.Text = 0
         End If
     End Sub

@@ -233,7 +233,7 @@ Public Class RamChlorOuput
             '******************************************************************************************************************************
             '************************Open File for Reading of Components*********************************************************
             '***********************************************************************************************************************
-            fs = New System.IO.FileStream(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+            fs = New System.IO.FileStream(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.Read, IO.FileShare.ReadWrite)
             r = New System.IO.StreamReader(fs)
 
             s = r.ReadLine
@@ -324,7 +324,7 @@ Public Class RamChlorOuput
             ' before each call or the folder would be prefixed twice.
             fileName = projorg.actFlderPath + fileName + ".csv"
 
-            fs = New System.IO.FileStream(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.ReadWrite)
+            fs = New System.IO.FileStream(fileName, IO.FileMode.OpenOrCreate, IO.FileAccess.Read, IO.FileShare.ReadWrite)
             r = New System.IO.StreamReader(fs)
 
             s = r.ReadLine
@@ -394,8 +394,8 @@ Public Class RamChlorOuput
             fs.Close()
 
         Catch ex As Exception
-            r.Close()
-            fs.Close()
+            If Not r Is Nothing Then r.Close()
+            If Not fs Is Nothing Then fs.Close()
             MsgBox("load ouput" + ex.Message)
         End Try
 

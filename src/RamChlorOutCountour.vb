@@ -127,11 +127,11 @@ Public Class RamChlorOutCountour
             Chart1.AxisY.Max = vv
             Chart1.AxisX.Min = 0
             ' The last X in the list is taken as the axis end, so X values in variables.var must
-            ' be listed in ascending order.
-            Chart1.AxisX.Max = ListBox4.Items(ListBox4.Items.Count - 1)
+            ' be listed in ascending order. The model writes them with a point.
+            Chart1.AxisX.Max = Double.Parse(ListBox4.Items(ListBox4.Items.Count - 1), Globalization.CultureInfo.InvariantCulture)
             MaxLast = vv
             MinLast = 0
-            XMaxLast = CType(ListBox4.Items(ListBox4.Items.Count - 1), Double)
+            XMaxLast = Double.Parse(ListBox4.Items(ListBox4.Items.Count - 1), Globalization.CultureInfo.InvariantCulture)
             XMinLast = 0
         Else
             Chart1.AxisY.Max = MaxLast
@@ -161,7 +161,7 @@ Public Class RamChlorOutCountour
         Dim k As Integer
         Try
             fileName = projorg.actFlderPath & "variables.var"
-            fstrm1 = New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.ReadWrite)
+            fstrm1 = New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
             s1 = New System.IO.StreamReader(fstrm1)
             strline = s1.ReadLine
             ' Same end test as in LoadOuput: a blank line ends the read just as end of file does.
@@ -346,7 +346,7 @@ Public Class RamChlorOutCountour
         Dim dkey As Object
         Try
             fileName = projorg.actFlderPath & fileName & ".csv"
-            fstrm1 = New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.ReadWrite)
+            fstrm1 = New System.IO.FileStream(fileName, System.IO.FileMode.Open, System.IO.FileAccess.Read, System.IO.FileShare.ReadWrite)
             s1 = New System.IO.StreamReader(fstrm1)
             strline = s1.ReadLine
             dkey = 0
@@ -394,8 +394,8 @@ Public Class RamChlorOutCountour
             s1.Close()
             fstrm1.Close()
         Catch ex As Exception
-            s1.Close()
-            fstrm1.Close()
+            If Not s1 Is Nothing Then s1.Close()
+            If Not fstrm1 Is Nothing Then fstrm1.Close()
             MsgBox("load ouput" & ex.Message)
             Exit Sub
         End Try

@@ -15,10 +15,9 @@ Public Class RamInputFile
         ' holds the output grid and times.
         Dim params As DataRow = data.Tables(0).Rows(0)
 
-        ' Create overwrites an existing file. With no Try block, a missing column or a DBNull
-        ' value throws mid-write, leaving a partial file and an open handle.
-        Dim oStream As New FileStream(fileName, FileMode.Create)
-        Dim oWrite As New StreamWriter(oStream)
+        ' The lines are gathered in memory and the file is written once at the end, so a missing
+        ' column or a DBNull value that throws mid-way leaves no partial file and no open handle.
+        Dim oWrite As New StringWriter()
 
         oWrite.WriteLine("***source zone parameters")
 
@@ -261,10 +260,9 @@ Public Class RamInputFile
             Db(concParams.Item("tMax")) _
         )
 
-        ' Closing the writer flushes it and closes oStream too, so the next call does nothing
-        ' more.
+        ' WriteAllText creates or overwrites the file.
+        File.WriteAllText(fileName, oWrite.ToString())
         oWrite.Close()
-        oStream.Close()
     End Sub
 
     ''' <summary>
@@ -283,10 +281,11 @@ Public Class RamInputFile
 
     ''' <summary>
     ''' Formats a real so it always carries a decimal point or an exponent. For example, 12 gives
-    ''' "12.", 2.5 gives "2.5" and 0.00001 gives "1E-05".
+    ''' "12.", 2.5 gives "2.5" and 0.00001 gives "1E-05", whatever the user's culture, as the model
+    ''' reads a point and commas separate the values.
     ''' </summary>
     Public Function Db(ByVal val As Double) As String
-        Dim strVal As String = CStr(val)
+        Dim strVal As String = val.ToString(Globalization.CultureInfo.InvariantCulture)
 
         ' Exponent form already reads as a real, so it is returned unchanged.
         If strVal.IndexOf("E") > 0 Then

@@ -148,6 +148,19 @@ Public Module Helpers
         Return rows
     End Function
 
+    ''' <summary>
+    ''' Runs a step under a culture whose decimal separator is a comma.
+    ''' </summary>
+    Public Sub InCommaCulture(ByVal body As Action)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            body()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     Public Sub CloseAll(ByVal main As MIDImainAPP)
         Using answers As New DialogAnswers(DialogResult.No)
             main.Close()

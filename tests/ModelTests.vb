@@ -59,6 +59,7 @@ Public Class ModelTests
         Assert.Equal("12.", writer.Db(12))
         Assert.Equal("2.5", writer.Db(2.5))
         Assert.Equal("1E-05", writer.Db(0.00001))
+        InCommaCulture(Sub() Assert.Equal("2.5", writer.Db(2.5)))
         Dim data As New XMLSchemaRamChlorINIT
         data.Namespace = "http://tempuri.org/XMLSchemaRamChlorINIT.xsd"
         data.ReadXml(Application.StartupPath & "/Projects/Tutorial 4/Tutorial 4.xml")
@@ -95,6 +96,10 @@ Public Class ModelTests
         Next
         Assert.True(System.IO.File.Exists(Path.Combine(folder, "risk.xml")))
         Assert.Same(main.InputForm.TabPage6, main.InputForm.TabControl2.SelectedTab)
+        ' The model writes times with a point, also where the user's culture has a comma.
+        File.WriteAllText(Path.Combine(folder, "risk.out"), "variables = x y z r1 r2 r3 r4 total" & vbLf & "zone, t= " & "2.5".PadLeft(20) & vbLf & "0 0 0 1 2 3 4 10" & vbLf)
+        InCommaCulture(Sub() DoubleClickNode(main, main.actTREE, "View File Output"))
+        Assert.Equal(2.5, output.Tables("OutTime").Rows(0)(0))
         CloseAll(main)
     End Sub
 

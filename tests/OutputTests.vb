@@ -81,6 +81,10 @@ Public Class OutputTests
         Dim later As List(Of Double()) = RowsAt(CsvRows(Path.Combine(folder, "Risk.csv")), 50, Double.NaN, 0)
         Assert.Equal(later(98)(8), form.Chart1.Value(3, 19), 6)
         Assert.NotEqual(risk(98)(8), later(98)(8))
+        ' The model writes X with a point, also where the user's culture has a comma.
+        File.AppendAllText(Path.Combine(folder, "variables.var"), "X,400.5" & vbLf)
+        InCommaCulture(Sub() DoubleClickNode(main, main.actTREE, "2D Contour"))
+        Assert.Equal(400.5, main.ContourForm.Chart1.AxisX.Max)
         CloseAll(main)
     End Sub
 

@@ -62,6 +62,9 @@ Public Class ProjectTests
         form.TextBox2.Text = "0"
         Raise(form, "TextBox2_Leave")
         Assert.Equal("1", form.TextBox2.Text)
+        form.TextBox2.Text = ""
+        Raise(form, "TextBox2_Leave")
+        Assert.Equal("1", form.TextBox2.Text)
         form.TextBox3.Text = "-5"
         Raise(form, "TextBox3_Leave")
         Assert.Equal("0.1", form.TextBox3.Text)
@@ -73,6 +76,11 @@ Public Class ProjectTests
         Assert.Equal("Component 3", form.TextBox16.Text)
         Using answers As New DialogAnswers()
             form.TextBox57.Text = "1.5"
+            Raise(form, "TextBox57_Leave")
+            Assert.Contains("Fraction Removed must be between 0 and 1", answers.AllSeen)
+        End Using
+        Using answers As New DialogAnswers()
+            form.TextBox57.Text = "abc"
             Raise(form, "TextBox57_Leave")
             Assert.Contains("Fraction Removed must be between 0 and 1", answers.AllSeen)
         End Using
