@@ -1,5 +1,5 @@
 ''' <summary>
-''' Running the model (J8), its input file format and the model output in the parameter form (J9).
+''' Running the model, its input file format and the model output in the parameter form.
 ''' </summary>
 Public Class ModelTests
 

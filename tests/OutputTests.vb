@@ -1,5 +1,5 @@
 ''' <summary>
-''' Output vs. Distance (J10) and 2D Contour (J11) after a model run.
+''' Output vs. Distance and 2D Contour after a model run.
 ''' </summary>
 Public Class OutputTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Starting, opening, editing and keeping projects through the main window (J1 to J7, J12).
+''' Starting, opening, editing and keeping projects through the main window.
 ''' </summary>
 Public Class ProjectTests
 
