@@ -109,20 +109,17 @@ Public Class ProjectOrg
 #End Region
 #Region " RETRIEVE ACTIVE PROJECT PATH "
     Public Function actRetrievePath() As String
-        Dim str As String = actPath
-        Return str
+        Return actPath
     End Function
 #End Region
 #Region " RETRIEVE ACTIVE PROJECT NAME "
     Public Function actRetrieveName() As String
-        Dim str As String = actName
-        Return str
+        Return actName
     End Function
 #End Region
 #Region " RETRIEVE ACTIVE PROJECT FOLDER PATH "
     Public Function actRetrieveFlderPath() As String
-        Dim str As String = actFlderPath
-        Return str
+        Return actFlderPath
     End Function
 #End Region
 #Region "RETRIEVE PROJECT PATH"
@@ -131,9 +128,7 @@ Public Class ProjectOrg
     ''' order.
     ''' </summary>
     Public Function retrievePath(ByVal rootIDX As Integer, ByVal itemIDX As Integer) As String
-        Dim str As String
-        str = pathTree.Nodes(rootIDX).Nodes(itemIDX).Text
-        Return str
+        Return pathTree.Nodes(rootIDX).Nodes(itemIDX).Text
     End Function
 #End Region
 #Region " DEL PROJECT "

@@ -366,8 +366,6 @@ Public Class RamChlorInput
         ' relative name resolves in the project folder.
         ChDir(projOrg.actFlderPath)
         Dim s As String
-        Dim p As New Process
-        p.EnableRaisingEvents = True
         s = projOrg.actFlderPath + "\" + projOrg.actName + ".BAT"
         ' This blocks the UI thread until the batch exits. The completion message shows whatever
         ' the exit code was.

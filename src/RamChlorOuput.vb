@@ -313,7 +313,6 @@ Public Class RamChlorOuput
     ''' set, and for concentration and risk only those at the chosen Y and Z.
     ''' </summary>
     Public Sub LoadOuput()
-        Dim firstFlag As Boolean = True
         Dim fs As System.IO.Stream
         Dim r As System.IO.StreamReader
         Dim s As String
@@ -383,9 +382,9 @@ Public Class RamChlorOuput
                     End If
                     valuesToLoad = True
                 Else
-                    ' firstFlag is always True, so the scan stops at the first row after the
-                    ' selected time block. Rows for one time must be contiguous.
-                    If valuesToLoad = firstFlag Then Exit While
+                    ' The scan stops at the first row after the selected time block. Rows for
+                    ' one time must be contiguous.
+                    If valuesToLoad Then Exit While
                 End If
 
                 s = r.ReadLine
@@ -403,10 +402,8 @@ Public Class RamChlorOuput
 
     Public Sub setFile()
 
-        Dim testFlag As Boolean = True
-
         ' The first call returns without choosing a file.
-        If flagFirst = testFlag Then
+        If flagFirst Then
             flagFirst = False
             Exit Sub
         End If
