@@ -260,7 +260,7 @@ Public Class RamChlorInput
         ' missing from the saved file.
         PictureBox1.Select()
 
-        CType(Me.BindingContext(XmlSchemaRamChlorINIT1), CurrencyManager).EndCurrentEdit()
+        Me.BindingContext(XmlSchemaRamChlorINIT1).EndCurrentEdit()
         Dim strInputFile As String = projOrg.actPath
         Dim ObjStreamWriter As System.IO.Stream
         ' FileMode.Create replaces the project file. Errors are not caught here and pass to the
@@ -277,7 +277,7 @@ Public Class RamChlorInput
     ''' </summary>
     Public Sub RunRamChlor()
         PictureBox1.Select()
-        CType(Me.BindingContext(XmlSchemaRamChlorINIT1), CurrencyManager).EndCurrentEdit()
+        Me.BindingContext(XmlSchemaRamChlorINIT1).EndCurrentEdit()
         mdiForm.CloseGraphicOut()
         If CheckErrors() Then
             Exit Sub

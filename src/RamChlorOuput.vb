@@ -240,7 +240,7 @@ Public Class RamChlorOuput
             ' Each line is key,value, and key T, X, Y or Z fills the time, X, Y or Z list. A value
             ' of NaN stops loading and hides the view.
             While s <> Nothing Or Trim(s) <> ""
-                arr = s.Split(CType(",", Char))
+                arr = s.Split(","c)
                 If Trim(arr(1)) = "NaN" Then
 
                     MsgBox("Please Check Input Parameters - Run Model to Fix Output File Errors", , "Not A Number - Error")
@@ -356,7 +356,7 @@ Public Class RamChlorOuput
 
             ' Ends at end of file or at the first empty line.
             While s <> Nothing Or Trim(s) <> ""
-                arr = s.Split(CType(",", Char))
+                arr = s.Split(","c)
 
                 ' Time is matched as trimmed text, so it must be written the same way here and in
                 ' variables.var.

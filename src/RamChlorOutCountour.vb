@@ -108,10 +108,10 @@ Public Class RamChlorOutCountour
         For Each dr As XMLSchemaRamChlorOutput1.OutputRow In XmlSchemaRamChlorOutput11.Tables(0).Rows
             ' vv starts at 0, so the Y axis top is never below 0; if every value is 0 or less, the
             ' axis range is 0 to 0.
-            If dr(dataInt) > vv Then vv = CType(dr(dataInt), Double)
+            If dr(dataInt) > vv Then vv = dr(dataInt)
 
-            Chart1.Value(kk, jj) = CType(dr(dataInt), Double)
-            Chart1.XValue(kk, jj) = CType(dr(1), Double)
+            Chart1.Value(kk, jj) = dr(dataInt)
+            Chart1.XValue(kk, jj) = dr(1)
             Chart1.Point(kk, jj).Color = GridColor
 
             kk = kk + 1
