@@ -21,7 +21,7 @@ Public Class RamChlorOuput
     ''' <summary>
     ''' Becomes 1 once the log axis minimum has been set.
     ''' </summary>
-    Private test As Integer = 0
+    Private axisYMinSet As Integer = 0
     ''' <summary>
     ''' The yr, y and z indexes hold the saved time, Y and Z selection per data set: 1 is
     ''' concentration, 2 is risk and 3 is discharge.
@@ -186,11 +186,11 @@ Public Class RamChlorOuput
                     DataGrid4.DataSource = XmlSchemaRamChlorOutput11.Tables(0)
                     If XmlSchemaRamChlorOutput11.Tables(0).Rows.Count < 2 Then
                         XmlSchemaRamChlorOutput11.Tables(0).Clear()
-                    ElseIf test = 0 Then
+                    ElseIf axisYMinSet = 0 Then
                         ' Chart1 has a base-10 log Y axis, which can't start at zero. The minimum
                         ' is set only on the first load that has data.
                         Chart1.AxisY.Min = 0.01
-                        test = 1
+                        axisYMinSet = 1
                     End If
 
                 Else
